@@ -342,7 +342,7 @@ Partial Public Class setup
     ''' Saves first if there are unsaved changes. If that save is cancelled, filechanged stays True,
     ''' nothing is assembled and "" is returned. On success it returns the source file name.
     ''' </summary>
-    Private Function HexDateiErstellenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) As String
+    Private Function HexDateiErstellenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) As String Handles HexDateiErstellenToolStripMenuItem.Click
 
         Dim dateiname As String = ""
 

@@ -138,6 +138,8 @@ Partial Public Class setup
             batdatei.WriteLine("avrdude.exe -p attiny2313 -c ponyser -P com1 -e -U lfuse:w:0xE2:m -U hfuse:w:0xDF:m -U efuse:w:0xFF:m -U f:w:""" + dateiname + "hex:i""")
         Else
             MsgBox("Es wurde kein Programmieradapter ausgewählt" + vbCr + vbCr + "Der Programmier-Vorgang wird abgebrochen!")
+            batdatei.Close()
+            My.Computer.FileSystem.DeleteFile(dateiname + "bat")
             Return
         End If
         batdatei.WriteLine("pause")
