@@ -300,6 +300,8 @@ Partial Public Class setup
 
         While counter1 < Len(Inhalt) And i = 0
             If Inhalt(counter1) = vbCr Then
+                ' A whole end line, nothing after its colon, ends the search here.
+                If find_position(Inhalt.Substring(position, counter1 - position), "end_speedprogression:") <> 0 Then Exit While
                 i = find_position(Inhalt.Substring(position, counter1 - position), ".db")
                 If i <> 0 Then
                     ' The +2 removes the line's vbCr and vbLf with it.
@@ -313,8 +315,9 @@ Partial Public Class setup
                 End If
             End If
             If counter1 > position Then
-                ' Checked against the partial line read so far. When it matches, position is the
-                ' start of the end line and becomes the insert point.
+                ' Checked against the partial line read so far, which finds an end line with text
+                ' after its colon. When it matches, position is the start of the end line and
+                ' becomes the insert point.
                 i = find_position(Inhalt.Substring(position, counter1 - position), "end_speedprogression:")
             Else
                 i = 0
