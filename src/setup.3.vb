@@ -646,9 +646,9 @@ Partial Public Class setup
         ' Fügen Sie Initialisierungen nach dem InitializeComponent()-Aufruf hinzu.
         Dim i As Integer
         ' Ensures 16 rows for hex positions 0 to F. Row 0 is test mode and rows 1 to 15 hold
-        ' distances.
-        If Hex_schalter.RowCount = 1 Then
-            Hex_schalter.Rows.Add(15)
+        ' distances. The grid has no new-row placeholder, which would keep no values under Mono.
+        If Hex_schalter.RowCount = 0 Then
+            Hex_schalter.Rows.Add(16)
         End If
         For i = 0 To 15
             Hex_schalter.Rows(i).Cells(0).Value = Hex(i)

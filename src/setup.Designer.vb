@@ -637,6 +637,7 @@ Partial Class setup
         '
         'Hex_schalter
         '
+        Me.Hex_schalter.AllowUserToAddRows = False
         Me.Hex_schalter.AllowUserToDeleteRows = False
         Me.Hex_schalter.AllowUserToResizeColumns = False
         Me.Hex_schalter.AllowUserToResizeRows = False

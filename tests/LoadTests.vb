@@ -26,6 +26,8 @@ Public Class LoadTests
                        Assert.Equal("Testmode", hex.Rows(0).Cells(1).Value)
                        Assert.Equal("1", hex.Rows(1).Cells(0).Value)
                        Assert.Equal(3000.0, CDbl(hex.Rows(1).Cells(1).Value))
+                       Assert.Equal("F", hex.Rows(15).Cells(0).Value)
+                       Assert.Equal(7660.0, CDbl(hex.Rows(15).Cells(1).Value))
 
                        Dim table As DataGridView = driver.Get(Of DataGridView)("ProgressionTable")
                        Assert.Equal(80, CInt(table.Rows(0).Cells(0).Value))
