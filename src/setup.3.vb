@@ -532,6 +532,8 @@ Partial Public Class setup
 
     Private Sub ProgressionTable_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProgressionTable.CellEndEdit
         If Not cleared Then
+            ' Mono raises CellEndEdit before CellLeave, so the typed value is taken into speed here.
+            ProgressionTable_CellLeave(sender, e)
             ' Puts back the value kept in speed, so a clamped entry shows its clamped number.
             ProgressionTable.Rows(cell.Y).Cells(cell.X).Value = speed(cell.X, cell.Y + 1)
         End If
