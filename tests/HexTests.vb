@@ -57,32 +57,31 @@ Public Class HexTests
         Assert.Empty(IO.Directory.GetFiles(driver.Folder, "*.bat"))
     End Sub
 
+    ''' <summary>Loads the source, chooses the adapter, starts flashing with start and returns
+    ''' what the programs that the batch files ran wrote.</summary>
+    Private Shared Function Flash(ByVal driver As FormDriver, ByVal adapter As String, ByVal start As Action) As String
+        Return Output(driver.Folder, Sub()
+                                         driver.Run(Sub()
+                                                        driver.Load(driver.Source())
+                                                        driver.Get(Of RadioButton)(adapter).Checked = True
+                                                        start()
+                                                    End Sub)
+                                     End Sub)
+    End Function
+
     <Fact>
     Sub ProgramButtonFlashesTheHexFileThroughTheChosenAdapter()
         Dim driver As New FormDriver()
-        Dim report As String = Output(driver.Folder, Sub()
-                                                         driver.Run(Sub()
-                                                                        driver.Load(driver.Source())
-                                                                        driver.Get(Of RadioButton)("RadioButton1").Checked = True
-                                                                        driver.Get(Of Button)("Button6").PerformClick()
-                                                                    End Sub)
-                                                     End Sub)
-        Dim hex As String = IO.Path.Combine(driver.Folder, "zendatia.hex")
+        Dim report As String = Flash(driver, "RadioButton1", Sub() driver.Get(Of Button)("Button6").PerformClick())
         Assert.Contains("part attiny2313, programmer stk200", report)
-        Assert.Contains("14 flash bytes from " & hex, report)
+        Assert.Contains("14 flash bytes from " & IO.Path.Combine(driver.Folder, "zendatia.hex"), report)
         Assert.Empty(IO.Directory.GetFiles(driver.Folder, "*.bat"))
     End Sub
 
     <Fact>
     Sub ProgramMenuFlashesTheHexFileThroughTheChosenAdapter()
         Dim driver As New FormDriver()
-        Dim report As String = Output(driver.Folder, Sub()
-                                                         driver.Run(Sub()
-                                                                        driver.Load(driver.Source())
-                                                                        driver.Get(Of RadioButton)("RadioButton2").Checked = True
-                                                                        driver.Get(Of ToolStripMenuItem)("ZendaTiaProgrammierenToolStripMenuItem").PerformClick()
-                                                                    End Sub)
-                                                     End Sub)
+        Dim report As String = Flash(driver, "RadioButton2", Sub() driver.Get(Of ToolStripMenuItem)("ZendaTiaProgrammierenToolStripMenuItem").PerformClick())
         Assert.Contains("programmer usbasp, port usb", report)
         Assert.Contains("flash bytes from " & IO.Path.Combine(driver.Folder, "zendatia.hex"), report)
         Assert.Empty(IO.Directory.GetFiles(driver.Folder, "*.bat"))

@@ -16,6 +16,14 @@ Public Class TableTests
         GetType(DataGridView).GetMethod("ProcessDataGridViewKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New KeyEventArgs(key)})
     End Sub
 
+    ''' <summary>Clicks the cell, types text and presses Enter.</summary>
+    Private Shared Sub Type(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        Press(grid, Keys.Enter)
+    End Sub
+
     Private Shared Function Shown(ByVal grid As DataGridView) As String
         Return String.Join(" ", grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value & "/" & r.Cells(1).Value))
     End Function
@@ -25,10 +33,7 @@ Public Class TableTests
         Dim driver As New FormDriver()
         driver.Run(Sub()
                        Dim grid As DataGridView = OpenTable(driver)
-                       grid.CurrentCell = grid.Rows(0).Cells(0)
-                       grid.BeginEdit(True)
-                       grid.EditingControl.Text = "100"
-                       Press(grid, Keys.Enter)
+                       Type(grid, 0, 0, "100")
                        Assert.Equal("100/140 80/120", Shown(grid))
                        Assert.Contains(".db 80, 120" & vbCrLf & ".db 100, 140" & vbCrLf & "end_speedprogression:", driver.Save("gespeichert.asm"))
                    End Sub)
@@ -39,10 +44,7 @@ Public Class TableTests
         Dim driver As New FormDriver()
         driver.Run(Sub()
                        Dim grid As DataGridView = OpenTable(driver)
-                       grid.CurrentCell = grid.Rows(1).Cells(1)
-                       grid.BeginEdit(True)
-                       grid.EditingControl.Text = "200"
-                       Press(grid, Keys.Enter)
+                       Type(grid, 1, 1, "200")
                        ' With Rad 168 a percentage above 252 / 168 * 100 = 150 is cut to 150.
                        Assert.Equal("120/140 80/150", Shown(grid))
                    End Sub)
