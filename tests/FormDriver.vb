@@ -52,11 +52,12 @@ Public Class FormDriver
         [Get](Of Button)("Button3").PerformClick()
     End Sub
 
-    ''' <summary>Saves through the button "Konfiguration speichern" and returns the saved text.</summary>
-    Function Save(ByVal name As String) As String
+    ''' <summary>Saves through the button "Konfiguration speichern", or the control named by via,
+    ''' and returns the saved text.</summary>
+    Function Save(ByVal name As String, Optional ByVal via As String = "Button4") As String
         Dim path As String = IO.Path.Combine(Folder, name)
         Answer(path)
-        [Get](Of Button)("Button4").PerformClick()
+        [Get](Of Object)(via).PerformClick()
         Return IO.File.ReadAllText(path)
     End Function
 

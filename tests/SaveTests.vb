@@ -24,10 +24,8 @@ Public Class SaveTests
         Dim driver As New FormDriver()
         driver.Run(Sub()
                        driver.Load(driver.Source("end_speedprogression:", "end_speedprogression: ; Ende"))
-                       driver.Answer(IO.Path.Combine(driver.Folder, "gespeichert.asm"))
-                       driver.Get(Of ToolStripMenuItem)("KonfigurationSpeichernToolStripMenuItem").PerformClick()
+                       Assert.Contains(Table & " ; Ende" & vbCrLf, driver.Save("gespeichert.asm", "KonfigurationSpeichernToolStripMenuItem"))
                    End Sub)
-        Assert.Contains(Table & " ; Ende" & vbCrLf, IO.File.ReadAllText(IO.Path.Combine(driver.Folder, "gespeichert.asm")))
     End Sub
 
 End Class
