@@ -8,7 +8,7 @@ Module BatchShell
         Dim start As New ProcessStartInfo("/bin/sh")
         start.UseShellExecute = False
         start.RedirectStandardInput = True
-        Dim sh As Process = Process.Start(start)
+        Dim sh As System.Diagnostics.Process = System.Diagnostics.Process.Start(start)
         For Each zeile As String In IO.File.ReadAllLines(PathName)
             If zeile.Trim.ToLower <> "pause" Then
                 sh.StandardInput.WriteLine(zeile)

@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Runtime.InteropServices
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -77,6 +78,30 @@ Public Class FormDriver
         Application.Run(Form)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
+
+    <DllImport("libc")>
+    Private Shared Function dup(ByVal fd As Integer) As Integer
+    End Function
+
+    <DllImport("libc")>
+    Private Shared Function dup2(ByVal oldfd As Integer, ByVal newfd As Integer) As Integer
+    End Function
+
+    ''' <summary>Runs work with this process's standard output going to a file, where the programs
+    ''' that the program starts write too, and returns what was written.</summary>
+    Function Output(ByVal work As Action) As String
+        Dim path As String = IO.Path.Combine(Folder, "stdout.txt")
+        Dim saved As Integer = dup(1)
+        Using file As IO.FileStream = IO.File.Create(path)
+            dup2(file.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
+            Try
+                work()
+            Finally
+                dup2(saved, 1)
+            End Try
+        End Using
+        Return IO.File.ReadAllText(path)
+    End Function
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
         For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()

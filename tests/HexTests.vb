@@ -1,30 +1,4 @@
-Imports System.Runtime.InteropServices
-
 Public Class HexTests
-
-    <DllImport("libc")>
-    Private Shared Function dup(ByVal fd As Integer) As Integer
-    End Function
-
-    <DllImport("libc")>
-    Private Shared Function dup2(ByVal oldfd As Integer, ByVal newfd As Integer) As Integer
-    End Function
-
-    ''' <summary>Runs work with this process's standard output going to a file, where the programs
-    ''' that the batch files start write too, and returns what was written.</summary>
-    Private Shared Function Output(ByVal folder As String, ByVal work As Action) As String
-        Dim path As String = IO.Path.Combine(folder, "stdout.txt")
-        Dim saved As Integer = dup(1)
-        Using file As IO.FileStream = IO.File.Create(path)
-            dup2(file.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
-            Try
-                work()
-            Finally
-                dup2(saved, 1)
-            End Try
-        End Using
-        Return IO.File.ReadAllText(path)
-    End Function
 
     Private Shared Sub AssertIntelHex(ByVal path As String)
         Dim lines As String() = IO.File.ReadAllLines(path)
@@ -60,13 +34,13 @@ Public Class HexTests
     ''' <summary>Loads the source, chooses the adapter, starts flashing with start and returns
     ''' what the programs that the batch files ran wrote.</summary>
     Private Shared Function Flash(ByVal driver As FormDriver, ByVal adapter As String, ByVal start As Action) As String
-        Return Output(driver.Folder, Sub()
-                                         driver.Run(Sub()
-                                                        driver.Load(driver.Source())
-                                                        driver.Get(Of RadioButton)(adapter).Checked = True
-                                                        start()
-                                                    End Sub)
-                                     End Sub)
+        Return driver.Output(Sub()
+                                 driver.Run(Sub()
+                                                driver.Load(driver.Source())
+                                                driver.Get(Of RadioButton)(adapter).Checked = True
+                                                start()
+                                            End Sub)
+                             End Sub)
     End Function
 
     <Fact>
