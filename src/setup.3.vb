@@ -304,9 +304,10 @@ Partial Public Class setup
                 If find_position(Inhalt.Substring(position, counter1 - position), "end_speedprogression:") <> 0 Then Exit While
                 i = find_position(Inhalt.Substring(position, counter1 - position), ".db")
                 If i <> 0 Then
-                    ' The +2 removes the line's vbCr and vbLf with it.
+                    ' The +2 removes the line's vbCr and vbLf with it. The two steps below bring
+                    ' counter1 back to position, the start of the next line.
                     Inhalt = Inhalt.Remove(position, counter1 - position + 2)
-                    counter1 = position
+                    counter1 = position - 2
                 End If
 
                 counter1 = counter1 + 1

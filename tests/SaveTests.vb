@@ -28,4 +28,14 @@ Public Class SaveTests
                    End Sub)
     End Sub
 
+    <Fact>
+    Sub SaveKeepsTheTableBeforeTheEndLabelAfterAnEmptyLine()
+        Dim driver As New FormDriver()
+        driver.Run(Sub()
+                       driver.Load(driver.Source("end_speedprogression:" & vbCrLf, vbCrLf & "end_speedprogression:" & vbCrLf & ".db 1, 2" & vbCrLf))
+                       Dim saved As String = driver.Save("gespeichert.asm")
+                       Assert.Contains("speedprogression:" & vbCrLf & vbCrLf & ".db 80, 120" & vbCrLf & ".db 120, 140" & vbCrLf & "end_speedprogression:" & vbCrLf & ".db 1, 2" & vbCrLf, saved)
+                   End Sub)
+    End Sub
+
 End Class
