@@ -28,6 +28,7 @@ Partial Public Class setup
 			' one.
 			tacho.Enabled = False
 			radumfang.Enabled = umfang_direkt.Checked
+			umfang_direkt.Enabled = False
 			Querschnitt.Enabled = False
 			Felgendurchmesser.Enabled = False
 			Reifenbreite.Enabled = False
@@ -343,8 +344,9 @@ Partial Public Class setup
 					filechanged = True
 				End If
 			Else
-				' Default circumference when Intervall or Rad is missing.
+				' Default circumference when Intervall or Rad is missing, or the lower limit if higher.
 				umfang = 1.98
+				If radumfang.Minimum > umfang Then umfang = radumfang.Minimum
 				filechanged = True
 			End If
 			' The value is clamped first because NumericUpDown.Value throws

@@ -28,6 +28,7 @@ Partial Public Class setup
             filechanged = False
             tacho.Enabled = False
             radumfang.Enabled = umfang_direkt.Checked
+            umfang_direkt.Enabled = False
             Querschnitt.Enabled = False
             Felgendurchmesser.Enabled = False
             Reifenbreite.Enabled = False
@@ -289,7 +290,8 @@ Partial Public Class setup
             radumfang.Minimum = CDec(Math.Round(Intervall / 255 + 0.01, 2))
             radumfang.Maximum = CDec(10)
             ' umfang_direkt is enabled only when Rad was found, so umfang is taken from the file
-            ' only if both Intervall and Rad are present. Otherwise it falls back to 1.98.
+            ' only if both Intervall and Rad are present. Otherwise it falls back to 1.98, or to
+            ' the lower limit if that is higher.
             If Intervall_Box.Enabled And umfang_direkt.Enabled Then
                 ' The value is rounded to 2 decimals to match the circumference box. For example,
                 ' 333 / 168 = 1.982 gives 1.98.
@@ -304,6 +306,7 @@ Partial Public Class setup
                 End If
             Else
                 umfang = 1.98
+                If radumfang.Minimum > umfang Then umfang = radumfang.Minimum
                 filechanged = True
             End If
             radumfang.Value = umfang
