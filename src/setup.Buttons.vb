@@ -168,33 +168,33 @@ Partial Public Class setup
         End If
     End Sub
 
-    Private Sub Radumfang_Tachoimpulse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radumfang_Tachoimpulse.Enter
+    Private Sub Radumfang_Tachoimpulse_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radumfang_Tachoimpulse.Enter
         ToolStripProgressBar1.Value = 2
         fuer_statusanzeige()
     End Sub
 
-    Private Sub Wegstrecken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Wegstrecken.Enter
+    Private Sub Wegstrecken_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Wegstrecken.Enter
         ' Each group's Enter sets a fixed step, rising by 20 up to 140. The bar's Maximum must be
         ' at least 140, since a Value above it throws.
         ToolStripProgressBar1.Value = 40
     End Sub
-    Private Sub Geschwindigkeitsprogression_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Geschwindigkeitsprogression.Enter
+    Private Sub Geschwindigkeitsprogression_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Geschwindigkeitsprogression.Enter
         ToolStripProgressBar1.Value = 60
     End Sub
 
-    Private Sub Pumpe_Regenmodus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pumpe_Regenmodus.Enter
+    Private Sub Pumpe_Regenmodus_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pumpe_Regenmodus.Enter
         ToolStripProgressBar1.Value = 80
     End Sub
 
-    Private Sub LEDs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LEDs.Enter
+    Private Sub LEDs_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LEDs.Enter
         ToolStripProgressBar1.Value = 100
     End Sub
 
-    Private Sub Notlaufmodus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Notlaufmodus.Enter
+    Private Sub Notlaufmodus_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Notlaufmodus.Enter
         ToolStripProgressBar1.Value = 120
     End Sub
 
-    Private Sub Adapter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Adapter.Enter
+    Private Sub Adapter_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Adapter.Enter
         ToolStripProgressBar1.Value = 140
     End Sub
 

@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class setup
 	Inherits System.Windows.Forms.Form
 
-	Private Sub KonfigurationLadenToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurationLadenToolStripMenuItem.Click
+	Private Sub KonfigurationLadenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurationLadenToolStripMenuItem.Click
 		' fileopened holds a DialogResult: 1 (OK) means a file is loaded. A Cancel (2) while a
 		' file is loaded becomes 3, which skips the load below and is turned back into 1 at the
 		' end, so the loaded file stays active.

@@ -375,11 +375,11 @@ Partial Public Class setup
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles RowsRemoved. Unless cleared is set, it rebuilds speed from
-    ''' every row still in ProgressionTable. The removal of the last row, the new-row placeholder
-    ''' that Mono takes out and puts back when the grid's handle is created, holds no entry.
+    ''' Unless cleared is set, rebuilds speed from every row still in ProgressionTable. The removal
+    ''' of the last row, the new-row placeholder that Mono takes out and puts back when the grid's
+    ''' handle is created, holds no entry.
     ''' </summary>
-    Private Sub ProgressionTable_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles ProgressionTable.RowsRemoved
+    Private Sub ProgressionTable_RowsRemoved(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles ProgressionTable.RowsRemoved
         If Not (cleared) And e.RowIndex < ProgressionTable.RowCount Then
             filechanged = True
             ' Starting at (1, 0) reserves speed(0, 0) as the count slot. With no rows, that slot

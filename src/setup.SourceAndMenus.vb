@@ -526,7 +526,7 @@ Partial Public Class setup
         radumfang.Value = Math.Round(umfang - 1, 2)
     End Sub
 
-    Private Sub ProgressionTable_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProgressionTable.CellEnter
+    Private Sub ProgressionTable_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProgressionTable.CellEnter
         ' Records the cell that the edit and leave handlers write to.
         cell = ProgressionTable.CurrentCellAddress
     End Sub
@@ -698,7 +698,7 @@ Partial Public Class setup
         Intervall_Box.Select(0, 4)
     End Sub
 
-    Private Sub Intervallbox_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Intervall_Box.ValueChanged
+    Private Sub Intervall_Box_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Intervall_Box.ValueChanged
         Dim n As Integer
         ' Ignored until a file is loaded, so setting the box during loading does not mark the file
         ' as changed.
