@@ -89,7 +89,6 @@ Partial Public Class setup
         End If
         If filechanged = True Then
             MessageBox.Show("Geänderte Konfiguration muß zuerst gespeichert werden")
-            dateiname = ""
             Return
         End If
 

@@ -287,8 +287,8 @@ Partial Public Class setup
             ' The lower limit keeps Rad = Intervall / umfang at or below 255. For example,
             ' Intervall 333 gives 333 / 255 + 0.01 = 1.3159, which rounds to 1.32 and gives a Rad
             ' of at most 252.
-            radumfang.Minimum = CDec(Math.Round(Intervall / 255 + 0.01, 2))
-            radumfang.Maximum = CDec(10)
+            radumfang.Minimum = Math.Round(Intervall / 255 + 0.01, 2)
+            radumfang.Maximum = 10
             ' umfang_direkt is enabled only when Rad was found, so umfang is taken from the file
             ' only if both Intervall and Rad are present. Otherwise it falls back to 1.98, or to
             ' the lower limit if that is higher.
@@ -317,7 +317,7 @@ Partial Public Class setup
             Intervall_Box.Maximum = Math.Round((255 * radumfang.Value) - 1)
             ' The interval is capped at 500 no matter how large the circumference is.
             If Intervall_Box.Maximum > 500 Then
-                Intervall_Box.Maximum = CDec(500)
+                Intervall_Box.Maximum = 500
             End If
 
             ' Every value is clamped before it is assigned to its box, because NumericUpDown.Value
@@ -347,7 +347,7 @@ Partial Public Class setup
             Offset_box.Maximum = Math.Round((240 * radumfang.Value * Rad) / 1000, 1)
             fileopened = 1
             If Offset_box.Maximum > 20 Then
-                Offset_box.Maximum = CDec(20)
+                Offset_box.Maximum = 20
             End If
             If Offset_box.Enabled Then
                 ' The value is compared after rounding to one decimal, the same way it is shown,
@@ -362,13 +362,13 @@ Partial Public Class setup
                     Offset_box.Value = Math.Round(((OffSet + 1) * Rad * radumfang.Value) / 1000, 1)
                 End If
             Else
-                Offset_box.Value = CDec(3)
+                Offset_box.Value = 3
                 filechanged = True
             End If
             ' This converts the shown offset back to the stored count, the inverse of the formula
             ' used above. For example, 3.3 * 1000 / 332.64 - 1 = 8.92 gives 9. The default 3 gives
             ' 8.02, which gives 8.
-            OffSet = CInt(((Offset_box.Value * 1000) / (radumfang.Value * Rad)) - 1)
+            OffSet = ((Offset_box.Value * 1000) / (radumfang.Value * Rad)) - 1
             If tacho.Enabled Then
                 If tacho.Minimum > Tachopulse Then
                     Tachopulse = tacho.Minimum
@@ -388,25 +388,25 @@ Partial Public Class setup
                 ' NoSignal is stored in quarter units and shown divided by 4. For example, the
                 ' default 40 shows as 10. Clamping multiplies the box limit by 4 again.
                 If NoSignal_box.Minimum > NoSignal / 4 Then
-                    NoSignal = CInt(NoSignal_box.Minimum * 4)
+                    NoSignal = NoSignal_box.Minimum * 4
                     filechanged = True
                 ElseIf NoSignal_box.Maximum < NoSignal / 4 Then
-                    NoSignal = CInt(NoSignal_box.Maximum * 4)
+                    NoSignal = NoSignal_box.Maximum * 4
                     filechanged = True
                 End If
             Else
                 NoSignal = 40
                 filechanged = True
             End If
-            NoSignal_box.Value = CDec(NoSignal / 4)
+            NoSignal_box.Value = NoSignal / 4
             If NotIntervall_box.Enabled Then
                 ' NotIntervall uses the same quarter units as NoSignal. For example, the default 8
                 ' shows as 2.
                 If NotIntervall_box.Minimum > NotIntervall / 4 Then
-                    NotIntervall = CInt(NotIntervall_box.Minimum * 4)
+                    NotIntervall = NotIntervall_box.Minimum * 4
                     filechanged = True
                 ElseIf NotIntervall_box.Maximum < NotIntervall / 4 Then
-                    NotIntervall = CInt(NotIntervall_box.Maximum * 4)
+                    NotIntervall = NotIntervall_box.Maximum * 4
                     filechanged = True
                 End If
             Else

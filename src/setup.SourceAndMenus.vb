@@ -365,8 +365,7 @@ Partial Public Class setup
 
         If filechanged Then
             MessageBox.Show("Geänderte Konfiguration muß zuerst gespeichert werden")
-            dateiname = ""
-            Return dateiname
+            Return ""
         End If
 
         Dim batchdatei As New IO.StreamWriter(dateiname + ".bat")
@@ -624,7 +623,7 @@ Partial Public Class setup
 
         While speed(1, 0) < speed(0, 0)
             speed(1, 0) = speed(1, 0) + 1
-            ProgressionTable.Rows.Add().ToString()
+            ProgressionTable.Rows.Add()
             ProgressionTable.Rows(speed(1, 0) - 1).Cells(0).Value = speed(0, speed(1, 0))
             ProgressionTable.Rows(speed(1, 0) - 1).Cells(1).Value = speed(1, speed(1, 0))
         End While
