@@ -8,7 +8,7 @@ Partial Public Class setup
         'load file to variables and enable textboxes
         If fileopened = 1 Then 'code to protect from passing to here twice
             fileopened = OpenFileDialog1.ShowDialog() 'Show File dialog
-            If fileopened = 2 Then
+            If fileopened = DialogResult.Cancel Then
                 fileopened = 3
             End If
         Else

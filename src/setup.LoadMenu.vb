@@ -9,7 +9,7 @@ Partial Public Class setup
 		' end, so the loaded file stays active.
 		If fileopened = 1 Then
 			fileopened = OpenFileDialog1.ShowDialog
-			If fileopened = 2 Then
+			If fileopened = DialogResult.Cancel Then
 				fileopened = 3
 			End If
 		Else

@@ -574,16 +574,16 @@ Partial Public Class setup
         ' only RadioButton4 checked, no case matches and the labels keep their text.
         Select Case True
             Case RadioButton1.Checked
-                ' The trailing Chr(34) appends a double quote to the displayed command.
-                Label61.Text = "avrdude.exe -p attiny2313 -c stk200 -e -U lfuse:w:0xE2:m -U hfuse:w:0xDF:m -U efuse:w:0xFF:m -U f:w:filename.hex:i " & Chr(34)
+                ' Each displayed command ends in a double quote.
+                Label61.Text = "avrdude.exe -p attiny2313 -c stk200 -e -U lfuse:w:0xE2:m -U hfuse:w:0xDF:m -U efuse:w:0xFF:m -U f:w:filename.hex:i " & ControlChars.Quote
                 ToolStripStatusLabel2.Text = "ATtiny2313"
                 ToolStripStatusLabel1.Text = "parallel"
             Case RadioButton2.Checked
-                Label61.Text = "avrdude.exe -p attiny2313 -P usb -c usbasp -e -U lfuse:w:0xE2:m -U hfuse:w:0xDF:m -U efuse:w:0xFF:m -U f:w:filename.hex:i " & Chr(34)
+                Label61.Text = "avrdude.exe -p attiny2313 -P usb -c usbasp -e -U lfuse:w:0xE2:m -U hfuse:w:0xDF:m -U efuse:w:0xFF:m -U f:w:filename.hex:i " & ControlChars.Quote
                 ToolStripStatusLabel2.Text = "ATtiny2313"
                 ToolStripStatusLabel1.Text = "ISP-Stick"
             Case RadioButton3.Checked
-                Label61.Text = "avrdude.exe -p attiny2313 -c ponyser -P com1 -e -U lfuse:w:0xE2:m -U hfuse:w:0xDF:m -U efuse:w:0xFF:m -U f:w:filename.hex:i " & Chr(34)
+                Label61.Text = "avrdude.exe -p attiny2313 -c ponyser -P com1 -e -U lfuse:w:0xE2:m -U hfuse:w:0xDF:m -U efuse:w:0xFF:m -U f:w:filename.hex:i " & ControlChars.Quote
                 ToolStripStatusLabel2.Text = "ATtiny2313"
                 ToolStripStatusLabel1.Text = "seriell"
             Case RadioButton5.Checked
