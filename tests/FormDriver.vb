@@ -38,10 +38,6 @@ Public Class FormDriver
         Return CType(field.GetValue(Form), T)
     End Function
 
-    Sub Invoke(ByVal method As String, ByVal ParamArray args As Object())
-        GetType(QuaveNix.setup).GetMethod(method, Flags).Invoke(Form, args)
-    End Sub
-
     ''' <summary>Queues the path typed into the next file dialog that opens.</summary>
     Sub Answer(ByVal path As String)
         answers.Enqueue(path)
